@@ -42,4 +42,55 @@ Public Class FormTests
             Assert.Equal(FormWindowState.Minimized, form.WindowState)
         End Using
     End Sub
+
+    Private Const Google = "http://www.google.co.uk/cse?cx=YOUR_SEARCH_ENGINE_ID&ie=ISO-8859-1&q={0}&sa=Search&siteurl=www.searchsite.example/google.htm"
+    Private Const YouTube = "http://www.youtube.com/results?search_query={0}"
+
+    <Theory>
+    <InlineData(False, False, "cats funny", "cats funny")>
+    <InlineData(True, False, "cats", "cats")>
+    <InlineData(True, True, "cats funny", Nothing)>
+    <InlineData(False, True, Nothing, "cats funny")>
+    Sub SearchOpensTheAddressesOfTheTicks(top As Boolean, bottom As Boolean, googleQuery As String, youTubeQuery As String)
+        Dim expected As New List(Of String)
+        If googleQuery IsNot Nothing Then expected.Add(String.Format(Google, googleQuery))
+        If youTubeQuery IsNot Nothing Then expected.Add(String.Format(YouTube, youTubeQuery))
+
+        ' The browser's stand-in is placed at each address that Mono's Process.Start runs as a file.
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim stub = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser"))
+        For Each address In expected
+            Dim place = Path.Combine(folder, address)
+            Directory.CreateDirectory(Path.GetDirectoryName(place))
+            Process.Start(New ProcessStartInfo("ln", "-s """ & stub & """ """ & place & """") With {.UseShellExecute = False}).WaitForExit()
+        Next
+
+        Dim before = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Try
+            Using form As New google_split_search1()
+                form.Show()
+                form.TextBox3.Text = "cats"
+                form.TextBox2.Text = "funny"
+                form.CheckBox1.Checked = top
+                form.CheckBox2.Checked = bottom
+                form.Button2.PerformClick()
+            End Using
+            Dim log = Path.Combine(folder, "browser.log")
+            Dim opened As New List(Of String)
+            Dim deadline = DateTime.Now.AddSeconds(10)
+            Do
+                Threading.Thread.Sleep(100)
+                If File.Exists(log) Then opened = File.ReadAllLines(log).ToList()
+            Loop Until opened.Count >= expected.Count OrElse DateTime.Now > deadline
+            Threading.Thread.Sleep(200)
+            opened = File.ReadAllLines(log).ToList()
+            opened.Sort()
+            expected.Sort()
+            Assert.Equal(expected, opened)
+        Finally
+            Environment.CurrentDirectory = before
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
