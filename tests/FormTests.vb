@@ -77,14 +77,12 @@ Public Class FormTests
                 form.Button2.PerformClick()
             End Using
             Dim log = Path.Combine(folder, "browser.log")
-            Dim opened As New List(Of String)
             Dim deadline = DateTime.Now.AddSeconds(10)
             Do
                 Threading.Thread.Sleep(100)
-                If File.Exists(log) Then opened = File.ReadAllLines(log).ToList()
-            Loop Until opened.Count >= expected.Count OrElse DateTime.Now > deadline
+            Loop Until (File.Exists(log) AndAlso File.ReadAllLines(log).Length >= expected.Count) OrElse DateTime.Now > deadline
             Threading.Thread.Sleep(200)
-            opened = File.ReadAllLines(log).ToList()
+            Dim opened = File.ReadAllLines(log).ToList()
             opened.Sort()
             expected.Sort()
             Assert.Equal(expected, opened)
