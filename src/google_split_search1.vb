@@ -8,9 +8,9 @@ Public Class google_split_search1
         ' Only the top line is sent, to both sites. The caption for this state is "GoogTube! Top
         ' Line".
         If CheckBox1.Checked = True And CheckBox2.Checked = False Then
-            System.Diagnostics.Process.Start("http://www.google.co.uk/cse?cx=YOUR_SEARCH_ENGINE_ID&ie=ISO-8859-1&q=" & TextBox3.Text & "&sa=Search&siteurl=www.searchsite.example/google.htm") ' Start a Google Search.
+            System.Diagnostics.Process.Start("http://www.google.co.uk/cse?cx=YOUR_SEARCH_ENGINE_ID&ie=ISO-8859-1&q=" & Uri.EscapeDataString(TextBox3.Text) & "&sa=Search&siteurl=www.searchsite.example/google.htm") ' Start a Google Search.
             ' Each Process.Start hands a URL to the default browser, so two calls open two pages.
-            System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & TextBox3.Text) ' Start a YouTube Search.
+            System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & Uri.EscapeDataString(TextBox3.Text)) ' Start a YouTube Search.
 
         ElseIf CheckBox1.Checked = True And CheckBox2.Checked = False And TextBox3.Text = " " Then ' Google Search
 
@@ -22,19 +22,19 @@ Public Class google_split_search1
 
             ' With both ticks clear, the two lines are joined with a space and sent to both sites.
             ' For example, "cats" and "funny" become the query "cats funny".
-            System.Diagnostics.Process.Start("http://www.google.co.uk/cse?cx=YOUR_SEARCH_ENGINE_ID&ie=ISO-8859-1&q=" & TextBox3.Text & " " & TextBox2.Text & "&sa=Search&siteurl=www.searchsite.example/google.htm")
-            System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & TextBox3.Text & " " & TextBox2.Text)
+            System.Diagnostics.Process.Start("http://www.google.co.uk/cse?cx=YOUR_SEARCH_ENGINE_ID&ie=ISO-8859-1&q=" & Uri.EscapeDataString(TextBox3.Text & " " & TextBox2.Text) & "&sa=Search&siteurl=www.searchsite.example/google.htm")
+            System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & Uri.EscapeDataString(TextBox3.Text & " " & TextBox2.Text))
 
         ElseIf CheckBox1.Checked = True And CheckBox2.Checked = True Then
 
             ' With both ticks set, only the custom search opens, using both lines.
-            System.Diagnostics.Process.Start("http://www.google.co.uk/cse?cx=YOUR_SEARCH_ENGINE_ID&ie=ISO-8859-1&q=" & TextBox3.Text & " " & TextBox2.Text & "&sa=Search&siteurl=www.searchsite.example/google.htm")
+            System.Diagnostics.Process.Start("http://www.google.co.uk/cse?cx=YOUR_SEARCH_ENGINE_ID&ie=ISO-8859-1&q=" & Uri.EscapeDataString(TextBox3.Text & " " & TextBox2.Text) & "&sa=Search&siteurl=www.searchsite.example/google.htm")
 
         ElseIf CheckBox1.Checked = False And CheckBox2.Checked = True Then
 
             ' Start YouTube Search
 
-            System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & TextBox3.Text & " " & TextBox2.Text)
+            System.Diagnostics.Process.Start("http://www.youtube.com/results?search_query=" & Uri.EscapeDataString(TextBox3.Text & " " & TextBox2.Text))
 
         End If
     End Sub

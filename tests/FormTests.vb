@@ -47,10 +47,10 @@ Public Class FormTests
     Private Const YouTube = "http://www.youtube.com/results?search_query={0}"
 
     <Theory>
-    <InlineData(False, False, "cats funny", "cats funny")>
+    <InlineData(False, False, "cats%20funny", "cats%20funny")>
     <InlineData(True, False, "cats", "cats")>
-    <InlineData(True, True, "cats funny", Nothing)>
-    <InlineData(False, True, Nothing, "cats funny")>
+    <InlineData(True, True, "cats%20funny", Nothing)>
+    <InlineData(False, True, Nothing, "cats%20funny")>
     Sub SearchOpensTheAddressesOfTheTicks(top As Boolean, bottom As Boolean, googleQuery As String, youTubeQuery As String)
         Dim expected As New List(Of String)
         If googleQuery IsNot Nothing Then expected.Add(String.Format(Google, googleQuery))
